@@ -173,35 +173,204 @@ Public Class fonksiyonlar
                 End If
             Next i
             FileClose(bildiri)
-            Select Case r_dil
-                Case 0
-                    ' global_msj is appended to rather than assigned, so only clear() empties it.
-                    global_msj += "İşlem Başarıyla Tamamlandı!|Dosya sayısı: " & UBound(emailfilelist) + 1 & vbNewLine & "Email sayısı: " & satir
-                    global_msj += vbNewLine & "|İşlem süresi: " & get_sure(DateDiff(DateInterval.Second, sure, Now))
-                Case 1
-                    global_msj += " Process was successfully completed!|Number of files: " & UBound(emailfilelist) + 1 & vbNewLine & "Number of emails: " & satir
-                    global_msj += vbNewLine & "| Process time: " & get_sure(DateDiff(DateInterval.Second, sure, Now))
-                Case 2
-                    global_msj += "Verfahren wurde erfolgreich beendet!|Anzahl der Ordner: " & UBound(emailfilelist) + 1 & vbNewLine & "Anzahl der E-Mails: " & satir
-                    global_msj += vbNewLine & "|Verfahrensdauer: " & get_sure(DateDiff(DateInterval.Second, sure, Now))
-                Case 3
-                    global_msj += "¡Acción terminada con éxito!|número de archivos:" & UBound(emailfilelist) + 1 & vbNewLine & "número de correos electronicos:" & satir
-                    global_msj += vbNewLine & "|duración de la acción:" & get_sure(DateDiff(DateInterval.Second, sure, Now))
-                Case 4
-                    global_msj += " Processus a été mené à bien!|Nombre de fichiers: " & UBound(emailfilelist) + 1 & vbNewLine & "Nombre de emails: " & satir
-                    global_msj += vbNewLine & "| Temps de processus: " & get_sure(DateDiff(DateInterval.Second, sure, Now))
-                Case 5
-                    global_msj += " Il processo è stato completato con successo!|Numero dei documenti: " & UBound(emailfilelist) + 1 & vbNewLine & "Numero delle email: " & satir
-                    global_msj += vbNewLine & "| Tempo Processo: " & get_sure(DateDiff(DateInterval.Second, sure, Now))
-            End Select
-            ' Raising progress(0, 0) before Finish signals that the run is over.
-            RaiseEvent progress(0, 0)
-            RaiseEvent Finish(global_msj)
+            bitir(UBound(emailfilelist) + 1, satir, sure)
         Catch ex As Exception
             RaiseEvent Return_Error(ex)
 
         End Try
 
+    End Sub
+    ''' <summary>
+    ''' Ends a run: appends the message in the language of r_dil (done, the number of files where
+    ''' dosyasayisi is above 0, the number of e-mails and the time), then raises progress(0, 0)
+    ''' and Finish.
+    ''' </summary>
+    Private Sub bitir(ByVal dosyasayisi As Integer, ByVal satir As Integer, ByVal sure As Date)
+        Dim k As String() = Nothing
+        Select Case r_dil
+            Case 0
+                k = {"İşlem Başarıyla Tamamlandı!", "Dosya sayısı: ", "Email sayısı: ", "İşlem süresi: "}
+            Case 1
+                k = {" Process was successfully completed!", "Number of files: ", "Number of emails: ", " Process time: "}
+            Case 2
+                k = {"Verfahren wurde erfolgreich beendet!", "Anzahl der Ordner: ", "Anzahl der E-Mails: ", "Verfahrensdauer: "}
+            Case 3
+                k = {"¡Acción terminada con éxito!", "número de archivos:", "número de correos electronicos:", "duración de la acción:"}
+            Case 4
+                k = {" Processus a été mené à bien!", "Nombre de fichiers: ", "Nombre de emails: ", " Temps de processus: "}
+            Case 5
+                k = {" Il processo è stato completato con successo!", "Numero dei documenti: ", "Numero delle email: ", " Tempo Processo: "}
+        End Select
+        If k IsNot Nothing Then
+            ' global_msj is appended to rather than assigned, so only clear() empties it.
+            global_msj += k(0) & "|" & If(dosyasayisi > 0, k(1) & dosyasayisi & vbNewLine, "") & k(2) & satir
+            global_msj += vbNewLine & "|" & k(3) & get_sure(DateDiff(DateInterval.Second, sure, Now))
+        End If
+        ' Raising progress(0, 0) before Finish signals that the run is over.
+        RaiseEvent progress(0, 0)
+        RaiseEvent Finish(global_msj)
+    End Sub
+    ''' <summary>
+    ''' Reads emailfile a line at a time and hands each line that is not blank to islem, raising
+    ''' progress and checking the cancel flag on every line. Returns False when the run was
+    ''' cancelled; the flag is then reset, as in Birlestir.
+    ''' </summary>
+    Private Function satirlari_oku(ByVal islem As Action(Of String)) As Boolean
+        Dim toplam As Integer = satirbul(emailfile)
+        Dim i As Integer
+        Using okuyucu As New StreamReader(emailfile, System.Text.Encoding.Default)
+            Dim satir As String = okuyucu.ReadLine()
+            While satir IsNot Nothing
+                If Me.cancel = True Then
+                    Me.cancel = False
+                    Return False
+                End If
+                If satir.Trim() <> String.Empty Then islem(satir)
+                i += 1
+                RaiseEvent progress(i, toplam)
+                Application.DoEvents()
+                satir = okuyucu.ReadLine()
+            End While
+        End Using
+        Return True
+    End Function
+    ''' <summary>
+    ''' Writes a new outputfile with the lines that donustur returns for each line of emailfile.
+    ''' </summary>
+    Private Sub satir_isi(ByVal donustur As Func(Of String, IEnumerable(Of String)))
+        Dim sure As Date = Now
+        Dim yazilan As Integer
+        Try
+            Using yazici As New StreamWriter(outputfile, False, System.Text.Encoding.Default)
+                Dim bitti As Boolean = satirlari_oku(Sub(satir)
+                                                         For Each yeni As String In donustur(satir)
+                                                             If yeni.Trim() <> String.Empty Then
+                                                                 yazici.WriteLine(yeni)
+                                                                 yazilan += 1
+                                                             End If
+                                                         Next
+                                                     End Sub)
+                If Not bitti Then Exit Sub
+            End Using
+            bitir(0, yazilan, sure)
+        Catch ex As Exception
+            RaiseEvent Return_Error(ex)
+        End Try
+    End Sub
+    Private Function listede_var(ByVal satir As String) As Boolean
+        For Each kelime As Object In filterlist.Items
+            If satir.ToLower().Contains(kelime.ToString().ToLower()) Then Return True
+        Next
+        Return False
+    End Function
+    ''' <summary>
+    ''' Filtre: the lines that hold none of the criteria in filterlist, letter case aside.
+    ''' </summary>
+    Public Sub Filtre()
+        satir_isi(Function(satir) If(listede_var(satir), New String() {}, New String() {satir}))
+    End Sub
+    ''' <summary>
+    ''' Listeden Seç: the lines that hold any of the words in filterlist, letter case aside.
+    ''' </summary>
+    Public Sub ListedenSec()
+        satir_isi(Function(satir) If(listede_var(satir), New String() {satir}, New String() {}))
+    End Sub
+    ''' <summary>
+    ''' Temizleyici: every word that holds "@" is an address; it is freed of Turkish letters when
+    ''' turkcekarakterengelli is set, and written when filtered keeps it.
+    ''' </summary>
+    Public Sub Temizle()
+        satir_isi(Function(satir)
+                      Dim adresler As New List(Of String)
+                      For Each kelime As String In satir.Split(" "c)
+                          If kelime.IndexOf("@") > -1 Then
+                              turkcekarakterengelle(kelime)
+                              If filtered(kelime) Then adresler.Add(kelime)
+                          End If
+                      Next
+                      Return adresler
+                  End Function)
+    End Sub
+    ''' <summary>
+    ''' Tekrarları Sil: each line once, where it first appears; letter case and surrounding spaces
+    ''' aside.
+    ''' </summary>
+    Public Sub TekrarSil()
+        Dim gorulen As New HashSet(Of String)
+        satir_isi(Function(satir) If(gorulen.Add(satir.Trim().ToLower()), New String() {satir}, New String() {}))
+    End Sub
+    ''' <summary>
+    ''' Değiştirme: every replace_find in a line becomes replace_change.
+    ''' </summary>
+    Public Sub Degistir()
+        satir_isi(Function(satir) New String() {satir.Replace(replace_find, replace_change)})
+    End Sub
+    ''' <summary>
+    ''' Listeye göre sil: the lines that are not in the file removeemailfiletext, letter case and
+    ''' surrounding spaces aside.
+    ''' </summary>
+    Public Sub ListeyeGoreSil()
+        Dim silinecek As New HashSet(Of String)
+        Try
+            For Each satir As String In File.ReadAllLines(removeemailfiletext, System.Text.Encoding.Default)
+                silinecek.Add(satir.Trim().ToLower())
+            Next
+        Catch ex As Exception
+            RaiseEvent Return_Error(ex)
+            Exit Sub
+        End Try
+        satir_isi(Function(satir) If(silinecek.Contains(satir.Trim().ToLower()), New String() {}, New String() {satir}))
+    End Sub
+    ''' <summary>
+    ''' Dosyaları Böl: with splitcase, parts of splitvalue lines each; otherwise splitvalue parts of
+    ''' nearly equal size. The parts are named after outputfile with _1, _2, … before its extension.
+    ''' </summary>
+    Public Sub Bol()
+        Dim sure As Date = Now
+        Dim yazici As StreamWriter = Nothing
+        Dim parca, yazilan As Integer
+        Dim onceki As Integer = -1
+        Try
+            If splitvalue < 1 Then
+                Throw New ArgumentException(If(r_dil = 0, "Bölme sayısı pozitif bir sayı olmalıdır.", "The split count must be a positive number."))
+            End If
+            Dim toplam As Integer = File.ReadLines(emailfile, System.Text.Encoding.Default).Count(Function(s) s.Trim() <> String.Empty)
+            Dim bitti As Boolean = satirlari_oku(Sub(satir)
+                                                     Dim bolum As Integer = If(splitcase, yazilan \ splitvalue, CInt(CLng(yazilan) * splitvalue \ toplam))
+                                                     If bolum <> onceki Then
+                                                         If yazici IsNot Nothing Then yazici.Close()
+                                                         parca += 1
+                                                         onceki = bolum
+                                                         yazici = New StreamWriter(parca_adi(parca), False, System.Text.Encoding.Default)
+                                                     End If
+                                                     yazici.WriteLine(satir)
+                                                     yazilan += 1
+                                                 End Sub)
+            If yazici IsNot Nothing Then yazici.Close()
+            If bitti Then bitir(parca, yazilan, sure)
+        Catch ex As Exception
+            RaiseEvent Return_Error(ex)
+        Finally
+            If yazici IsNot Nothing Then yazici.Close()
+        End Try
+    End Sub
+    Private Function parca_adi(ByVal parca As Integer) As String
+        Return Path.Combine(Path.GetDirectoryName(outputfile), Path.GetFileNameWithoutExtension(outputfile) & "_" & parca & Path.GetExtension(outputfile))
+    End Function
+    ''' <summary>
+    ''' Sırala A - Z: all lines sorted A to Z; with splitcase, by the domain after "@" first.
+    ''' </summary>
+    Public Sub Sirala()
+        Dim sure As Date = Now
+        Dim satirlar As New List(Of String)
+        Try
+            If Not satirlari_oku(AddressOf satirlar.Add) Then Exit Sub
+            Dim harf As StringComparer = StringComparer.CurrentCultureIgnoreCase
+            File.WriteAllLines(outputfile, satirlar.OrderBy(Function(s) If(splitcase, s.Substring(s.IndexOf("@") + 1), String.Empty), harf).ThenBy(Function(s) s, harf), System.Text.Encoding.Default)
+            bitir(0, satirlar.Count, sure)
+        Catch ex As Exception
+            RaiseEvent Return_Error(ex)
+        End Try
     End Sub
     Public Event progress(ByVal value As Integer, ByVal max As Integer)
     Public Event Finish(msg As String)

@@ -11,7 +11,10 @@ Public MustInherit Class FormTest
     Implements IDisposable
 
     Protected form As Cool_Mail_Formatter.Form1
+    Protected finished As String
+    Protected failure As Exception
     Protected ReadOnly work As String = Path.Combine(Path.GetTempPath(), "cmf-tests")
+    Private ReadOnly timers As New List(Of Timer)
 
     Protected Shared Function StartupFile(ByVal name As String) As String
         Return Path.Combine(Application.StartupPath, name)
@@ -25,10 +28,13 @@ Public MustInherit Class FormTest
         Else
             File.WriteAllText(StartupFile("liste.xml"), xml, Encoding.GetEncoding("iso-8859-9"))
         End If
+        If Directory.Exists(work) Then Directory.Delete(work, True)
         Directory.CreateDirectory(work)
         form = New Cool_Mail_Formatter.Form1
         form.Show()
         Application.DoEvents()
+        AddHandler form.fonk.Finish, Sub(msg) finished = msg
+        AddHandler form.fonk.Return_Error, Sub(ex) failure = ex
     End Sub
 
     Protected Function Find(Of T As Control)(ByVal name As String) As T
@@ -45,14 +51,15 @@ Public MustInherit Class FormTest
     End Sub
 
     ''' <summary>
-    ''' Answers the next modal form of type T that opens, by calling answer on it, from a timer on
-    ''' the modal loop; message boxes are answered the same way.
+    ''' Answers the next modal form of type T (other than Form1) that opens, by calling answer on
+    ''' it, from a timer on the modal loop; with T = Form this answers a message box.
     ''' </summary>
-    Protected Shared Sub AnswerNext(Of T As Form)(ByVal answer As Action(Of T))
+    Protected Sub AnswerNext(Of T As Form)(ByVal answer As Action(Of T))
         Dim timer As New Timer With {.Interval = 50}
+        timers.Add(timer)
         AddHandler timer.Tick, Sub()
                                    For Each open As Form In Application.OpenForms
-                                       If TypeOf open Is T AndAlso open.Visible Then
+                                       If TypeOf open Is T AndAlso open IsNot form AndAlso open.Visible Then
                                            timer.Stop()
                                            answer(CType(open, T))
                                            Return
@@ -68,7 +75,24 @@ Public MustInherit Class FormTest
         Return p
     End Function
 
+    ''' <summary>Selects the tab, then names the input file and the output file.</summary>
+    Protected Function OnTab(ByVal tab As String, ByVal input As String) As String
+        form.TabControl1.SelectedTab = Find(Of TabPage)(tab)
+        form.txt0email.Text = input
+        form.txt0savefile.Text = Path.Combine(work, "out.txt")
+        Return form.txt0savefile.Text
+    End Function
+
+    ''' <summary>Clicks the start button and closes the message box that reports the end.</summary>
+    Protected Sub ClickStart()
+        AnswerNext(Of Form)(Sub(box) box.Close())
+        Click(form.PictureBox1)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
+        For Each timer As Timer In timers
+            timer.Dispose()
+        Next
         If form IsNot Nothing Then form.Dispose()
         File.Delete(StartupFile("temple.dat"))
         File.Delete(StartupFile("liste.xml"))
