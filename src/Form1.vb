@@ -58,6 +58,9 @@ Partial Public Class Form1
         InitializeComponent()
 
         'Add any initialization after the InitializeComponent() call.
+        ' Mono scales the designer's AutoScaleBaseSize to its own font and then moves the controls
+        ' anchored right in the tab pages out of sight; the layout is kept as designed there.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then Me.AutoScale = False
 
     End Sub
 
