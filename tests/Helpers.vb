@@ -41,10 +41,6 @@ Public MustInherit Class FormTest
         Return CType(form.Controls.Find(name, True)(0), T)
     End Function
 
-    Protected Function MenuItem(ByVal name As String) As ToolStripItem
-        Return form.MainMenuStrip.Items.Find(name, True)(0)
-    End Function
-
     ''' <summary>Raises Click on any control, as a mouse click does.</summary>
     Protected Shared Sub Click(ByVal c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {EventArgs.Empty})
