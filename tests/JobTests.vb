@@ -9,14 +9,18 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Merge_WritesTheListedFilesOneAfterTheOther()
+    Public Sub Merge_WritesTheListedFilesByteForByteWithALineBreakBetween()
         Dim output As String = OnTab("TabPage3", "")
-        form.ListBox1.Items.Add(WorkFile("a.txt", "a@x.com", "b@x.com"))
-        form.ListBox1.Items.Add(WorkFile("b.txt", "c@y.com"))
+        Dim first As Byte() = Text.Encoding.UTF8.GetBytes("şğü@x.com" & vbCrLf & "b@x.com")
+        Dim second As Byte() = Text.Encoding.UTF8.GetBytes("öçı@y.com" & vbCrLf)
+        File.WriteAllBytes(Path.Combine(work, "a.txt"), first)
+        File.WriteAllBytes(Path.Combine(work, "b.txt"), second)
+        form.ListBox1.Items.Add(Path.Combine(work, "a.txt"))
+        form.ListBox1.Items.Add(Path.Combine(work, "b.txt"))
         ClickStart()
 
         Assert.Null(failure)
-        Assert.Equal({"a@x.com", "b@x.com", "c@y.com"}, File.ReadAllLines(output).Where(Function(l) l <> "").ToArray())
+        Assert.Equal(first.Concat(New Byte() {13, 10}).Concat(second).ToArray(), File.ReadAllBytes(output))
         Assert.Contains("Number of files: 2", finished)
     End Sub
 
