@@ -20,6 +20,11 @@ Public Class fonksiyonlar
     Public turkcekarakterengelli As Boolean
     Public cancel As Boolean
     Private global_msj As String
+    ''' <summary>
+    ''' The machine's text encoding for the jobs' files, without the byte-order mark that Mono's UTF-8
+    ''' default would write at the start of every output file.
+    ''' </summary>
+    Friend Shared ReadOnly kodlama As System.Text.Encoding = If(System.Text.Encoding.Default.GetPreamble().Length > 0, New System.Text.UTF8Encoding(False), System.Text.Encoding.Default)
     Sub New()
         cancel = False
     End Sub
@@ -218,7 +223,7 @@ Public Class fonksiyonlar
     Private Function satirlari_oku(ByVal islem As Action(Of String)) As Boolean
         Dim toplam As Integer = satirbul(emailfile)
         Dim i As Integer
-        Using okuyucu As New StreamReader(emailfile, System.Text.Encoding.Default)
+        Using okuyucu As New StreamReader(emailfile, kodlama)
             Dim satir As String = okuyucu.ReadLine()
             While satir IsNot Nothing
                 If Me.cancel = True Then
@@ -241,7 +246,7 @@ Public Class fonksiyonlar
         Dim sure As Date = Now
         Dim yazilan As Integer
         Try
-            Using yazici As New StreamWriter(outputfile, False, System.Text.Encoding.Default)
+            Using yazici As New StreamWriter(outputfile, False, kodlama)
                 Dim bitti As Boolean = satirlari_oku(Sub(satir)
                                                          For Each yeni As String In donustur(satir)
                                                              If yeni.Trim() <> String.Empty Then
@@ -312,7 +317,7 @@ Public Class fonksiyonlar
     Public Sub ListeyeGoreSil()
         Dim silinecek As New HashSet(Of String)
         Try
-            For Each satir As String In File.ReadAllLines(removeemailfiletext, System.Text.Encoding.Default)
+            For Each satir As String In File.ReadAllLines(removeemailfiletext, kodlama)
                 silinecek.Add(satir.Trim().ToLower())
             Next
         Catch ex As Exception
@@ -334,14 +339,14 @@ Public Class fonksiyonlar
             If splitvalue < 1 Then
                 Throw New ArgumentException(If(r_dil = 0, "Bölme sayısı pozitif bir sayı olmalıdır.", "The split count must be a positive number."))
             End If
-            Dim toplam As Integer = File.ReadLines(emailfile, System.Text.Encoding.Default).Count(Function(s) s.Trim() <> String.Empty)
+            Dim toplam As Integer = File.ReadLines(emailfile, kodlama).Count(Function(s) s.Trim() <> String.Empty)
             Dim bitti As Boolean = satirlari_oku(Sub(satir)
                                                      Dim bolum As Integer = If(splitcase, yazilan \ splitvalue, CInt(CLng(yazilan) * splitvalue \ toplam))
                                                      If bolum <> onceki Then
                                                          If yazici IsNot Nothing Then yazici.Close()
                                                          parca += 1
                                                          onceki = bolum
-                                                         yazici = New StreamWriter(parca_adi(parca), False, System.Text.Encoding.Default)
+                                                         yazici = New StreamWriter(parca_adi(parca), False, kodlama)
                                                      End If
                                                      yazici.WriteLine(satir)
                                                      yazilan += 1
@@ -366,7 +371,7 @@ Public Class fonksiyonlar
         Try
             If Not satirlari_oku(AddressOf satirlar.Add) Then Exit Sub
             Dim harf As StringComparer = StringComparer.CurrentCultureIgnoreCase
-            File.WriteAllLines(outputfile, satirlar.OrderBy(Function(s) If(splitcase, s.Substring(s.IndexOf("@") + 1), String.Empty), harf).ThenBy(Function(s) s, harf), System.Text.Encoding.Default)
+            File.WriteAllLines(outputfile, satirlar.OrderBy(Function(s) If(splitcase, s.Substring(s.IndexOf("@") + 1), String.Empty), harf).ThenBy(Function(s) s, harf), kodlama)
             bitir(0, satirlar.Count, sure)
         Catch ex As Exception
             RaiseEvent Return_Error(ex)

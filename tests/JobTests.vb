@@ -56,10 +56,11 @@ Public Class JobTests
     Public Sub Replace_ChangesEveryOccurrence()
         Dim output As String = OnTab("TabPage7", WorkFile("in.txt", "a@hotmial.com", "hotmial@hotmial.com", "b@x.com"))
         form.findtext.Text = "hotmial"
-        form.replacetext.Text = "hotmail"
+        form.replacetext.Text = "hötmail"
         ClickStart()
 
-        Assert.Equal({"a@hotmail.com", "hotmail@hotmail.com", "b@x.com"}, File.ReadAllLines(output))
+        Dim expected As String = String.Join(Environment.NewLine, {"a@hötmail.com", "hötmail@hötmail.com", "b@x.com", ""})
+        Assert.Equal(Text.Encoding.UTF8.GetBytes(expected), File.ReadAllBytes(output))
     End Sub
 
     <Fact>
