@@ -22,6 +22,9 @@ Public Class RuleTests
         Assert.False(fonk.filtered("ali12345@x.com"))
         Assert.True(fonk.filtered("ali1234@x.com"))
         Assert.True(fonk.filtered("12a345@x.com"))
+
+        Start("1")
+        Assert.True(form.filtered("a..b@x.com"))
     End Sub
 
     <Fact>
