@@ -140,7 +140,7 @@ Public Class fonksiyonlar
                     ' boundary. The flag is reset so the next run is not cancelled at once, and no
                     ' Finish event is raised.
                     If Me.cancel = True Then
-                        FileClose(bildiri)
+                        FileClose(bildiri, x)
                         Me.cancel = False
                         Exit Sub
                     End If
@@ -180,6 +180,7 @@ Public Class fonksiyonlar
             FileClose(bildiri)
             bitir(UBound(emailfilelist) + 1, satir, sure)
         Catch ex As Exception
+            FileClose(bildiri, x)
             RaiseEvent Return_Error(ex)
 
         End Try

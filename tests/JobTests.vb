@@ -22,6 +22,11 @@ Public Class JobTests
         Assert.Null(failure)
         Assert.Equal(first.Concat(New Byte() {13, 10}).Concat(second).ToArray(), File.ReadAllBytes(output))
         Assert.Contains("Number of files: 2", finished)
+
+        form.ListBox1.Items.Add(Path.Combine(work, "missing.txt"))
+        ClickStart()
+        Assert.IsType(Of FileNotFoundException)(failure)
+        File.WriteAllText(output, "")
     End Sub
 
     <Fact>
