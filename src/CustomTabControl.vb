@@ -197,7 +197,9 @@ Public Class CustomTabControl
         Dim sel_tabbounds As Rectangle = Me.GetTabRect(SelectedIndex)
         Dim br2 As New LinearGradientBrush(sel_tabbounds, tab_Sel_color1, tab_Sel_color2, LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(br2, sel_tabbounds)
-        e.Graphics.DrawRectangle(New Pen(tab_cap_color2), sel_tabbounds)
+        Dim pen2 As New Pen(tab_cap_color2)
+        e.Graphics.DrawRectangle(pen2, sel_tabbounds)
+        pen2.Dispose()
         br2.Dispose()
 
         ' Sets the color of selected tab page text
@@ -210,8 +212,8 @@ Public Class CustomTabControl
         If Not Me.DesignMode Then
             PaintTransparentBackground(pevent.Graphics, ClientRectangle)
         Else
-            Dim gradientbrush As New LinearGradientBrush(Me.Bounds, tab_cap_color1, tab_cap_color2, LinearGradientMode.Vertical)
-            pevent.Graphics.FillRectangle(gradientbrush, Me.Bounds)
+            Dim gradientbrush As New LinearGradientBrush(ClientRectangle, tab_cap_color1, tab_cap_color2, LinearGradientMode.Vertical)
+            pevent.Graphics.FillRectangle(gradientbrush, ClientRectangle)
             gradientbrush.Dispose()
 
         End If
@@ -273,6 +275,7 @@ Public Class CustomTabControl
 
             ' Paints background for selected tab
             If index = SelectedIndex Then
+                mainBrush.Dispose()
                 mainBrush = New LinearGradientBrush(tabbounds, tab_Sel_color1, tab_Sel_color2, LinearGradientMode.Vertical)
             End If
 
@@ -288,6 +291,7 @@ Public Class CustomTabControl
         ' Paints border
         Dim mainPen As Pen = New Pen(tab_cap_color1)
         If index = SelectedIndex Then
+            mainPen.Dispose()
             mainPen = New Pen(ThemedColors.ToolBorder)
         End If
 
@@ -309,9 +313,9 @@ Public Class CustomTabControl
         If tabImage IsNot Nothing Then
 
             Dim img_rect As Rectangle = GetTabRect(index)
-            ' Draws a square of side Height-2 near the right end. For a 70x21 tab at x=0 this is
+            ' Draws a square of side Height-2 near the right end. For a 70x21 tab at (0,2) this is
             ' 19x19 at (45,4).
-            graph.DrawImage(tabImage, img_rect.Right - img_rect.Height - 4, 4, img_rect.Height - 2, img_rect.Height - 2)
+            graph.DrawImage(tabImage, img_rect.Right - img_rect.Height - 4, img_rect.Top + 2, img_rect.Height - 2, img_rect.Height - 2)
 
         End If
 
@@ -348,6 +352,8 @@ Public Class CustomTabControl
         ' Draws text
         Dim tabRectangleF As RectangleF = New RectangleF(tabtextbounds.X, tabtextbounds.Y, tabtextbounds.Width, tabtextbounds.Height)
         graph.DrawString(tabtext, tabfont, tabTextbrush, tabRectangleF, stringflags)
+        If tabfont IsNot Me.Font Then tabfont.Dispose()
+        stringflags.Dispose()
 
     End Sub
 

@@ -40,6 +40,7 @@ Public Class cancel
         ' Only the area inside this path is drawn and takes clicks.
         myGraphicPath.AddRectangle(New Rectangle(0, 0, Me.Width, Me.Height))
         Me.Region = New System.Drawing.Region(myGraphicPath)
+        myGraphicPath.Dispose()
 
         ' Any value outside 0 to 5 keeps the Turkish text set in the designer.
         If r_dil = 0 Then
