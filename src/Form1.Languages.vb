@@ -598,4 +598,128 @@ Partial Public Class Form1
         Me.UpdateStyles()
     End Sub
 
+#Region "translates"
+
+    Private Sub Translate_French()
+        Me.Text = "Cool Mail Formatter 2.0 Version entière  'www.mailtools.example' "
+        ' The full-version title is set first and replaced only in demo mode. The demo title
+        ' follows r_dil, not the language this method applies, so the French screen can show
+        ' another language's demo title.
+        Dim boo As Boolean = demo
+        If boo = True Then
+            KayıtToolStripMenuItem.Visible = True
+            KayıtToolStripMenuItem.Text = "Registre"
+            boo = r_dil = 0
+            If boo = True Then
+                Me.Text = "Cool Mail Formatter 2.0 - Demo Sürüm ' www.mailtools.example '"
+            Else
+                boo = r_dil = 1
+                If boo = True Then
+                    Me.Text = "Cool Mail Formatter 2.0 - Demo Version ' www.mailtools.example '"
+                Else
+                    boo = r_dil = 2
+                    If boo = True Then
+                        Me.Text = "Cool Mail Formatter 2.0 - Demoversion ' www.mailtools.example '"
+                    Else
+                        boo = r_dil = 3
+                        If boo = True Then
+                            Me.Text = "Cool Mail Formatter 2.0 – Versión demo ' www.mailtools.example '"
+                        Else
+                            boo = r_dil = 4
+                            If boo = True Then
+                                Me.Text = "Cool Mail Formatter 2.0 – Démonstration de la version '"
+                            Else
+                                boo = r_dil = 5
+                                If boo = True Then Me.Text = "Cool Mail Formatter 2.0 – Versione Demo ' www.mailtools.example '"
+                            End If
+                        End If
+                    End If
+                End If
+            End If
+        End If
+        MenuItem1.Text = "Document" : MenuItem2.Text = "Fermer" : MenuItem3.Text = "Opération" : MenuItem4.Text = "À propos de " : MenuItem5.Text = "Programmes et extensions" : MenuItem6.Text = "&Visitez le site Internet" : MenuItem7.Text = "Cachez il Programmle Programme "
+        MenuItem11.Text = "Langue" : MenuItem12.Text = "Turc" : MenuItem13.Text = "Anglais" : MenuItem14.Text = "Allemand" : MenuItem15.Text = "Espagnol" : MenuItem16.Text = "Français" : MenuItem17.Text = "Italien"
+        TabPage3.Text = "Combinez" : Label4.Text = "Celui-ci COMBINE les listes ou les adresses e-mails dans des fichiers séparés." : Button4.Text = "Ajouter" : Button6.Text = "Enlever"
+        TabPage4.Text = "Filtre" : Label5.Text = "Cette option ""FILTRES"" votre liste d’adresses selon les critères choisis par vous et l’enregistrer dans un autre document." : Button7.Text = "Ajouter" : Button8.Text = "Enlever"
+        TabPage5.Text = "Nettoyage" : Label6.Text = "Cela enlève l’email Adresseses qui inclut des erreurs de battre et ""il Nettoie"" votre liste de email""" : Label1.Text = "OPTIONS NETTOYAGE " : Label17.Text = "Ici vous pouvez sélectionner les critères dans la section NETTOYAGE." : CheckBox1.Text = "Corrigez les textes y compris les lettres turques" : CheckBox2.Text = "Enlever les email qui a des doubles points ou le point à la fin." : CheckBox5.Text = "Enlever les emails qui ont la même lettre répété 3 fois ou plus un après l’autre." : CheckBox6.Text = "Enlever les emails qui ont 5 ou plus d’écrit des nombres un après les autres." : Label8.Text = " Il doit être d’ espace entre vos emails et les autres lettres ou écrit. Autrement le programme n’a pas la possibilité de vérifier les emails et feuilles comme ils sont."
+        TabPage1.Text = "Enlever les répétitions " : Label2.Text = "Ceci enlève la ""Même"" adresses email dans votre liste d’envoi. Vous aurez la possibilité d’avoir tous les e-mails adresse par écrit une fois."
+        TabPage7.Text = "Remplacez" : Label10.Text = "Cela permettra de trouver tous les mots et les extensions dans votre liste d’email et il ""REPLACE"" avec une 2ème critères que vous définirez." : GroupBox5.Text = "Rechercher" : GroupBox6.Text = "Remplacez"
+        TabPage8.Text = "Sélectionnez dans la liste" : Label11.Text = "Cela fera un balayage selon les termes des courriers électroniques que vous devez ajouter du côté droit ou selon certaines extensions que vous définirez et il enregistre les e-mails d’inclure ces mots dans un autre"" DOCUMENT ""." : XpButton5.Text = "Ajouter" : XpButton6.Text = "Supprimer" : GroupBox7.Text = "Ecrire le mot" & vbTab
+        TabPage6.Text = "Enlever conformément à la liste" : Label7.Text = "Compare deux différentes listes de courrier et ""EXCLUT"" les mêmes listes de diffusion de la liste" & vbTab & "." : GroupBox8.Text = "Liste des postes à enlever "
+        TabPage2.Text = "Répartissez les fichiers" : Label3.Text = "Selon le nombre de mails ou le nombre de fichiers que vous le souhaitez, ce ""SÉPARE"" mail du destinataire dans votre liste d’adresses" & vbTab & "." : RadioButton1.Text = "Selon le nombre d’e-mails" : RadioButton2.Text = "Selon le nombre de fichiers"
+        TabPage10.Text = "TriA-z" : Label9.Text = "Cette sorte l’ensemble de votre e-mail liste par ordre alphabétique "" A à Z ." : Label29.Text = "Cette sorte l’ensemble de votre e-mail liste par ordre "" Domain ." : SmoothProgressBar1.Text = "Situation: En attendant" & vbTab
+        btnDsyAc.Caption = "À partir du fichier" : MatrıxButton1.Caption = "Sauver"
+        btnAdd.Text = "Ajouter" : BtnSil.Text = "Supprimer" : Button2.Text = "Ajouter" : Button1.Text = "Supprimer" : Button5.Text = "Prendre Critères" : Button9.Text = "Sauver" : Button3.Text = "Advance" : Button11.Text = "Ajouter" : Button10.Text = "Supprimer"
+        MatrıxButton2.Caption = "À partir du fichier"
+        ' All three states use the same image, so the button looks the same whether enabled or
+        ' disabled.
+        stop_button.Image = My.Resources.stop_fr : stop_button.Disable_image = My.Resources.stop_fr : stop_button.Enable_image = My.Resources.stop_fr
+        Me.PictureBox1.Image = My.Resources.start_fr : Me.PictureBox1.Disable_image = My.Resources.start_fr : Me.PictureBox1.Enable_image = My.Resources.start_fr
+        GroupBox1.Text = "E-mail List" : GroupBox3.Text = "E-mail listes" : GroupBox4.Text = "Listes de sortie"
+        GroupBox9.Text = "Divine Mode" : GroupBox10.Text = "Trier Mode"
+        KapatToolStripMenuItem.Text = "Fermez" : ProgramıGösterToolStripMenuItem.Text = "Écran entier"
+        Me.UpdateStyles()
+
+    End Sub
+
+    Private Sub Translate_Italiano()
+        Me.Text = "Cool Mail Formatter 2.0 Versione intera  'www.mailtools.example' "
+        ' As in Translate_French, the demo title here follows r_dil, not Italian.
+        Dim boo As Boolean = demo
+        If boo = True Then
+            KayıtToolStripMenuItem.Visible = True
+            KayıtToolStripMenuItem.Text = "Registro"
+            boo = r_dil = 0
+            If boo = True Then
+                Me.Text = "Cool Mail Formatter 2.0 - Demo Sürüm ' www.mailtools.example '"
+            Else
+                boo = r_dil = 1
+                If boo = True Then
+                    Me.Text = "Cool Mail Formatter 2.0 - Demo Version ' www.mailtools.example '"
+                Else
+                    boo = r_dil = 2
+                    If boo = True Then
+                        Me.Text = "Cool Mail Formatter 2.0 - Demoversion ' www.mailtools.example '"
+                    Else
+                        boo = r_dil = 3
+                        If boo = True Then
+                            Me.Text = "Cool Mail Formatter 2.0 – Versión demo ' www.mailtools.example '"
+                        Else
+                            boo = r_dil = 4
+                            If boo = True Then
+                                Me.Text = "Cool Mail Formatter 2.0 – Démonstration de la version '"
+                            Else
+                                boo = r_dil = 5
+                                If boo = True Then Me.Text = "Cool Mail Formatter 2.0 – Versione Demo ' www.mailtools.example '"
+                            End If
+                        End If
+                    End If
+                End If
+            End If
+        End If
+        MenuItem1.Text = "Documento" : MenuItem2.Text = "Esci" : MenuItem3.Text = "Operazione" : MenuItem4.Text = "Riguardo a " : MenuItem5.Text = "Programmi e correlati " : MenuItem6.Text = "&visita il Sito Web" : MenuItem7.Text = "Nascondi il Programma "
+        MenuItem11.Text = "Lingua" : MenuItem12.Text = "Turco" : MenuItem13.Text = "Inglese" : MenuItem14.Text = "Tedesco" : MenuItem15.Text = "Spagnolo" : MenuItem16.Text = "Francese" : MenuItem17.Text = "Italiano"
+        TabPage3.Text = "Unisci" : Label4.Text = "Questa opzione UNISCE le liste di posta o gli indirizzi email presenti in documenti separati." : Button4.Text = "Aggiungi" : Button6.Text = "Rimuovi"
+        TabPage4.Text = "Filtro" : Label5.Text = "Questa opzione ""FILTRA"" la vostra lista di posta in accordo ai criteri scelti da voi e la salva in un documento diverso." : Button7.Text = "Aggiungi" : Button8.Text = "Rimuovi"
+        TabPage5.Text = "Pulizia" : Label6.Text = "Questa opzione rimuove gli indirizzi email che includono errori di battitura e ""PULISCE"" la tua lista email""" : Label1.Text = "OPZIONI PULIZIA " : Label17.Text = "Qui puoi selezionare i criteri nella sezione pulizia." : CheckBox1.Text = "Correggi i testi includendo le lettere turche" : CheckBox2.Text = "Rimuovere gli indirizzi email che hanno doppi punti o il punto alla fine." : CheckBox5.Text = "Rimuovere gli indirizzi email che hanno la stessa lettera ripetuta 3 volte o più una dopo l’altra." : CheckBox6.Text = "Rimuovere gli indirizzi email che hanno 5 o più numeri scritti uno dopo l’altro." : Label8.Text = "Ci deve essere spazio tra le tue email e le altre lettere o scritte. Altrimenti il programma non ha la possibilità di controllarle e le lascia così come sono."
+        TabPage1.Text = "Rimuovi le ripetizioni " : Label2.Text = "Questa opzione rimuove gli ""STESSI"" indirizzi email presenti nella tua lista di posta. Da la possibilità di avere ogni indirizzo email scritto una singola volta."
+        TabPage7.Text = "Sostituisci" : Label10.Text = "Questa opzione trova tutte le parole presenti e gli annessi nella tua lista email e li ""SOSTITUISCE"" con un 2° criterio che tu determinerai." : GroupBox5.Text = "Trova" : GroupBox6.Text = "Sostituisci"
+        TabPage8.Text = "Seleziona dalla lista" : Label11.Text = "Questa opzione fa una scansione in accordo alle parole – delle email che aggiungerai dal lato destro o in accordo ad alcuni annessi che determinerai e salva le email incluedendo queste parole in un altro"" DOCUMENTO ""." : XpButton5.Text = "Aggiungi" : XpButton6.Text = "Rimuovi" : GroupBox7.Text = "Scrivi la parola"
+        TabPage6.Text = "Rimuovi in accordo alla lista" : Label7.Text = "Metti a confronto due liste di indirizzi email e ""ESCLUDI"" le stesse liste di email dalla lista." : GroupBox8.Text = "Lista di unità da rimuovere "
+        TabPage2.Text = "Dividi i documenti" : Label3.Text = "in accordo al numero di email o al numero di documenti che desideri, questa opzione ""DIVIDE"" gli indirizzi email nella tua lista email." : RadioButton1.Text = "In accordo al numero di email" : RadioButton2.Text = "In accordo al numero di Documenti"
+        TabPage10.Text = "Classifica come A - Z" : Label9.Text = "Questa opzione clessifica l'intera lista delle tue email in ordine alfabetico da ""A a Z""." : Label29.Text = "Questa opzione clessifica l'intera lista delle tue email in ordine da ""Domain""." : SmoothProgressBar1.Text = "Stato: in attesa"
+        btnDsyAc.Caption = "Da file" : MatrıxButton1.Caption = "Salvare"
+        btnAdd.Text = "Aggiungere" : BtnSil.Text = "Rimuovere" : Button2.Text = "Aggiungere" : Button1.Text = "Rimuovere" : Button5.Text = "Prendete Criteri" : Button9.Text = "Salvare" : Button3.Text = "Advance" : Button11.Text = "Aggiungere" : Button10.Text = "Rimuovere"
+        MatrıxButton2.Caption = "Da file"
+        stop_button.Image = My.Resources.stop_it : stop_button.Disable_image = My.Resources.stop_it : stop_button.Enable_image = My.Resources.stop_it
+        Me.PictureBox1.Image = My.Resources.start_it : Me.PictureBox1.Disable_image = My.Resources.start_it : Me.PictureBox1.Enable_image = My.Resources.start_it
+        GroupBox1.Text = "E-mail List" : GroupBox3.Text = "E-mail elenchi" : GroupBox4.Text = "Elenco di uscita"
+        GroupBox9.Text = "Modalità Divina" : GroupBox10.Text = "Ordina Mode"
+        KapatToolStripMenuItem.Text = "Chiudi" : ProgramıGösterToolStripMenuItem.Text = "Schermo intero"
+        Me.UpdateStyles()
+
+    End Sub
+
+#End Region
+
 End Class
