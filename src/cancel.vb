@@ -21,19 +21,19 @@ Public Class cancel
     ''' <summary>
     ''' When the form is shown with ShowDialog, setting DialogResult closes it and returns Yes.
     ''' </summary>
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click, btnDsyAc.Click
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.Click, btnEvet.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.Yes
     End Sub
 
     ''' <summary>
     ''' Closes a modal form and returns No.
     ''' </summary>
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click, MatrıxButton1.Click
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click, btnHayir.Click
         Me.DialogResult = System.Windows.Forms.DialogResult.No
 
     End Sub
 
-    Private Sub cikis_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub cancel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Shape
 
         Dim myGraphicPath As New System.Drawing.Drawing2D.GraphicsPath
@@ -45,28 +45,28 @@ Public Class cancel
         ' Any value outside 0 to 5 keeps the Turkish text set in the designer.
         If r_dil = 0 Then
             Label1.Text = "Çalışmakta olan işlemi durdurmak istediğinizden emin misiniz?"
-            btnDsyAc.Caption = "Evet"
-            MatrıxButton1.Caption = "Hayır"
+            btnEvet.Caption = "Evet"
+            btnHayir.Caption = "Hayır"
         ElseIf r_dil = 1 Then
             Label1.Text = "Are you sure you want to stop the current process?"
-            btnDsyAc.Caption = "Yes"
-            MatrıxButton1.Caption = "No"
+            btnEvet.Caption = "Yes"
+            btnHayir.Caption = "No"
         ElseIf r_dil = 2 Then
             Label1.Text = "Sind Sie sicher, dass Sie das laufende Verfahren stoppen möchten?"
-            btnDsyAc.Caption = "Ja"
-            MatrıxButton1.Caption = "Nein"
+            btnEvet.Caption = "Ja"
+            btnHayir.Caption = "Nein"
         ElseIf r_dil = 3 Then
             Label1.Text = "¿Estás seguro quieres parar la acción en curso?"
-            btnDsyAc.Caption = "Si"
-            MatrıxButton1.Caption = "No"
+            btnEvet.Caption = "Si"
+            btnHayir.Caption = "No"
         ElseIf r_dil = 4 Then
             Label1.Text = "Êtes-vous sûr de vouloir arrêter le processus en cours?"
-            btnDsyAc.Caption = "Oui"
-            MatrıxButton1.Caption = "Non"
+            btnEvet.Caption = "Oui"
+            btnHayir.Caption = "Non"
         ElseIf r_dil = 5 Then
             Label1.Text = "Sei sicuro di voler interrompere il processo in corso?"
-            btnDsyAc.Caption = "Si"
-            MatrıxButton1.Caption = "No"
+            btnEvet.Caption = "Si"
+            btnHayir.Caption = "No"
         End If
 
     End Sub

@@ -21,8 +21,8 @@ Partial Class cikis
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
-    Private WithEvents MatrıxButton1 As Mytab.Mytab.MATRIXButton
-    Private WithEvents btnDsyAc As Mytab.Mytab.MATRIXButton
+    Private WithEvents btnHayir As Mytab.Mytab.MATRIXButton
+    Private WithEvents btnEvet As Mytab.Mytab.MATRIXButton
     Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -36,8 +36,8 @@ Partial Class cikis
         Me.PictureBox3 = New System.Windows.Forms.PictureBox
         Me.PictureBox4 = New System.Windows.Forms.PictureBox
         Me.PictureBox5 = New System.Windows.Forms.PictureBox
-        Me.MatrıxButton1 = New Mytab.Mytab.MATRIXButton
-        Me.btnDsyAc = New Mytab.Mytab.MATRIXButton
+        Me.btnHayir = New Mytab.Mytab.MATRIXButton
+        Me.btnEvet = New Mytab.Mytab.MATRIXButton
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -105,73 +105,73 @@ Partial Class cikis
         Me.PictureBox5.TabIndex = 5
         Me.PictureBox5.TabStop = False
         '
-        'MatrıxButton1
+        'btnHayir
         '
-        Me.MatrıxButton1.ActiveAlpha = 100
-        Me.MatrıxButton1.ActiveColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MatrıxButton1.AutoScroll = True
-        Me.MatrıxButton1.BackColor = System.Drawing.Color.Transparent
-        Me.MatrıxButton1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.MatrıxButton1.btnimage = Nothing
-        Me.MatrıxButton1.Caption = "Hayır"
-        Me.MatrıxButton1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.MatrıxButton1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MatrıxButton1.HoverAlpha = 100
-        Me.MatrıxButton1.HoverColor = System.Drawing.Color.SteelBlue
-        Me.MatrıxButton1.Image = Nothing
-        Me.MatrıxButton1.Location = New System.Drawing.Point(227, 120)
-        Me.MatrıxButton1.MoveColor1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton1.MoveColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton1.Movedown1 = System.Drawing.Color.Silver
-        Me.MatrıxButton1.Movedown2 = System.Drawing.Color.DarkGray
-        Me.MatrıxButton1.Movenormal1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton1.Movenormal2 = System.Drawing.Color.Silver
-        Me.MatrıxButton1.Name = "MatrıxButton1"
-        Me.MatrıxButton1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.MatrıxButton1.ShapeStyle = Mytab.Mytab.Style.Circle
-        Me.MatrıxButton1.Size = New System.Drawing.Size(59, 28)
-        Me.MatrıxButton1.TabIndex = 31
-        Me.MatrıxButton1.VievState = Mytab.Mytab.VState.Pressed
-        Me.MatrıxButton1.ViewImage = True
+        Me.btnHayir.ActiveAlpha = 100
+        Me.btnHayir.ActiveColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.btnHayir.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnHayir.AutoScroll = True
+        Me.btnHayir.BackColor = System.Drawing.Color.Transparent
+        Me.btnHayir.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnHayir.btnimage = Nothing
+        Me.btnHayir.Caption = "Hayır"
+        Me.btnHayir.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnHayir.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnHayir.HoverAlpha = 100
+        Me.btnHayir.HoverColor = System.Drawing.Color.SteelBlue
+        Me.btnHayir.Image = Nothing
+        Me.btnHayir.Location = New System.Drawing.Point(227, 120)
+        Me.btnHayir.MoveColor1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.btnHayir.MoveColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.btnHayir.Movedown1 = System.Drawing.Color.Silver
+        Me.btnHayir.Movedown2 = System.Drawing.Color.DarkGray
+        Me.btnHayir.Movenormal1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.btnHayir.Movenormal2 = System.Drawing.Color.Silver
+        Me.btnHayir.Name = "btnHayir"
+        Me.btnHayir.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.btnHayir.ShapeStyle = Mytab.Mytab.Style.Circle
+        Me.btnHayir.Size = New System.Drawing.Size(59, 28)
+        Me.btnHayir.TabIndex = 31
+        Me.btnHayir.VievState = Mytab.Mytab.VState.Pressed
+        Me.btnHayir.ViewImage = True
         '
-        'btnDsyAc
+        'btnEvet
         '
-        Me.btnDsyAc.ActiveAlpha = 100
-        Me.btnDsyAc.ActiveColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.btnDsyAc.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnDsyAc.AutoScroll = True
-        Me.btnDsyAc.BackColor = System.Drawing.Color.Transparent
-        Me.btnDsyAc.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.btnDsyAc.btnimage = Nothing
-        Me.btnDsyAc.Caption = "Evet"
-        Me.btnDsyAc.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.btnDsyAc.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btnDsyAc.HoverAlpha = 100
-        Me.btnDsyAc.HoverColor = System.Drawing.Color.SteelBlue
-        Me.btnDsyAc.Image = Nothing
-        Me.btnDsyAc.Location = New System.Drawing.Point(128, 120)
-        Me.btnDsyAc.MoveColor1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.btnDsyAc.MoveColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.btnDsyAc.Movedown1 = System.Drawing.Color.Silver
-        Me.btnDsyAc.Movedown2 = System.Drawing.Color.DarkGray
-        Me.btnDsyAc.Movenormal1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.btnDsyAc.Movenormal2 = System.Drawing.Color.Silver
-        Me.btnDsyAc.Name = "btnDsyAc"
-        Me.btnDsyAc.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.btnDsyAc.ShapeStyle = Mytab.Mytab.Style.Circle
-        Me.btnDsyAc.Size = New System.Drawing.Size(59, 28)
-        Me.btnDsyAc.TabIndex = 30
-        Me.btnDsyAc.VievState = Mytab.Mytab.VState.Pressed
-        Me.btnDsyAc.ViewImage = True
+        Me.btnEvet.ActiveAlpha = 100
+        Me.btnEvet.ActiveColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.btnEvet.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnEvet.AutoScroll = True
+        Me.btnEvet.BackColor = System.Drawing.Color.Transparent
+        Me.btnEvet.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.btnEvet.btnimage = Nothing
+        Me.btnEvet.Caption = "Evet"
+        Me.btnEvet.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnEvet.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnEvet.HoverAlpha = 100
+        Me.btnEvet.HoverColor = System.Drawing.Color.SteelBlue
+        Me.btnEvet.Image = Nothing
+        Me.btnEvet.Location = New System.Drawing.Point(128, 120)
+        Me.btnEvet.MoveColor1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.btnEvet.MoveColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.btnEvet.Movedown1 = System.Drawing.Color.Silver
+        Me.btnEvet.Movedown2 = System.Drawing.Color.DarkGray
+        Me.btnEvet.Movenormal1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.btnEvet.Movenormal2 = System.Drawing.Color.Silver
+        Me.btnEvet.Name = "btnEvet"
+        Me.btnEvet.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.btnEvet.ShapeStyle = Mytab.Mytab.Style.Circle
+        Me.btnEvet.Size = New System.Drawing.Size(59, 28)
+        Me.btnEvet.TabIndex = 30
+        Me.btnEvet.VievState = Mytab.Mytab.VState.Pressed
+        Me.btnEvet.ViewImage = True
         '
         'cikis
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
         Me.ClientSize = New System.Drawing.Size(304, 166)
-        Me.Controls.Add(Me.MatrıxButton1)
-        Me.Controls.Add(Me.btnDsyAc)
+        Me.Controls.Add(Me.btnHayir)
+        Me.Controls.Add(Me.btnEvet)
         Me.Controls.Add(Me.PictureBox3)
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.PictureBox4)

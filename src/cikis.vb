@@ -9,13 +9,13 @@ Public Class cikis
     ''' </summary>
     Public r_dil As Integer
     '' Evet butunu
-    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDsyAc.Click, PictureBox2.Click
+    Private Sub PictureBox2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEvet.Click, PictureBox2.Click
         ' When the form is shown with ShowDialog, setting DialogResult closes it and returns this
         ' value to the caller.
         Me.DialogResult = DialogResult.Yes
     End Sub
     ''Hayır butonu
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatrıxButton1.Click, PictureBox3.Click
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHayir.Click, PictureBox3.Click
         Me.DialogResult = DialogResult.No
     End Sub
 
@@ -32,28 +32,28 @@ Public Class cikis
         ' Dile gore yazi belirleme
         If r_dil = 0 Then
             Label1.Text = "Cool Mail Formatter'dan çıkmak istediğinizden emin misiniz?"
-            btnDsyAc.Caption = "Evet"
-            MatrıxButton1.Caption = "Hayır"
+            btnEvet.Caption = "Evet"
+            btnHayir.Caption = "Hayır"
         ElseIf r_dil = 1 Then
             Label1.Text = "Are you sure want to quit Cool Mail Formatter?"
-            btnDsyAc.Caption = "Yes"
-            MatrıxButton1.Caption = "No"
+            btnEvet.Caption = "Yes"
+            btnHayir.Caption = "No"
         ElseIf r_dil = 2 Then
             Label1.Text = "Sind Sie sicher, dass Sie Cool Mail Formatter verlassen möchten?"
-            btnDsyAc.Caption = "Ja"
-            MatrıxButton1.Caption = "Nein"
+            btnEvet.Caption = "Ja"
+            btnHayir.Caption = "Nein"
         ElseIf r_dil = 3 Then
             Label1.Text = "¿Estás seguro quieres terminar Cool Mail Formatter?"
-            btnDsyAc.Caption = "Si"
-            MatrıxButton1.Caption = "No"
+            btnEvet.Caption = "Si"
+            btnHayir.Caption = "No"
         ElseIf r_dil = 4 Then
             Label1.Text = "Voulez-vous vraiment à la sortie deCool Mail Formatter?"
-            btnDsyAc.Caption = "Oui"
-            MatrıxButton1.Caption = "Non"
+            btnEvet.Caption = "Oui"
+            btnHayir.Caption = "Non"
         ElseIf r_dil = 5 Then
             Label1.Text = "Sei sicuro di voler uscire da Cool Mail Formatter?"
-            btnDsyAc.Caption = "Si"
-            MatrıxButton1.Caption = "No"
+            btnEvet.Caption = "Si"
+            btnHayir.Caption = "No"
         End If
     End Sub
 

@@ -65,7 +65,7 @@ Public Class RuleTests
                                            If stopped Then Return
                                            stopped = True
                                            Assert.True(form.stop_button.Visible)
-                                           AnswerNext(Of Cool_Mail_Formatter.cancel)(Sub(dialog) Click(dialog.Controls.Find("btnDsyAc", True)(0)))
+                                           AnswerNext(Of Cool_Mail_Formatter.cancel)(Sub(dialog) Click(dialog.Controls.Find("btnEvet", True)(0)))
                                            Click(form.stop_button)
                                        End Sub
         Click(form.PictureBox1)
