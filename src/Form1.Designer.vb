@@ -17,7 +17,7 @@ Partial Public Class Form1
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.GroupBox4 = New System.Windows.Forms.GroupBox
-        Me.MatrıxButton1 = New Mytab.Mytab.MATRIXButton
+        Me.MatrixButton1 = New Mytab.Mytab.MATRIXButton
         Me.txt0savefile = New System.Windows.Forms.TextBox
         Me.SmoothProgressBar2 = New SPB.SmoothProgressBar
         Me.ProgressBar1 = New SPB.SmoothProgressBar
@@ -122,7 +122,7 @@ Partial Public Class Form1
         Me.XpButton6 = New XPButton.XPButton
         Me.TabPage6 = New System.Windows.Forms.TabPage
         Me.GroupBox8 = New System.Windows.Forms.GroupBox
-        Me.MatrıxButton2 = New Mytab.Mytab.MATRIXButton
+        Me.MatrixButton2 = New Mytab.Mytab.MATRIXButton
         Me.removeemaillist = New System.Windows.Forms.TextBox
         Me.Label7 = New System.Windows.Forms.Label
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
@@ -213,7 +213,7 @@ Partial Public Class Form1
         Me.GroupBox4.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GroupBox4.Controls.Add(Me.MatrıxButton1)
+        Me.GroupBox4.Controls.Add(Me.MatrixButton1)
         Me.GroupBox4.Controls.Add(Me.PictureBox2)
         Me.GroupBox4.Controls.Add(Me.txt0savefile)
         Me.GroupBox4.Location = New System.Drawing.Point(12, 0)
@@ -223,35 +223,35 @@ Partial Public Class Form1
         Me.GroupBox4.TabStop = False
         Me.GroupBox4.Text = "Çıktı Listeleri"
         '
-        'MatrıxButton1
+        'MatrixButton1
         '
-        Me.MatrıxButton1.ActiveAlpha = 100
-        Me.MatrıxButton1.ActiveColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MatrıxButton1.AutoScroll = True
-        Me.MatrıxButton1.BackColor = System.Drawing.Color.Transparent
-        Me.MatrıxButton1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.MatrıxButton1.btnimage = Nothing
-        Me.MatrıxButton1.Caption = "Kaydet"
-        Me.MatrıxButton1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.MatrıxButton1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MatrıxButton1.HoverAlpha = 100
-        Me.MatrıxButton1.HoverColor = System.Drawing.Color.SteelBlue
-        Me.MatrıxButton1.Image = My.Resources.Resources.disket
-        Me.MatrıxButton1.Location = New System.Drawing.Point(584, 23)
-        Me.MatrıxButton1.MoveColor1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton1.MoveColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton1.Movedown1 = System.Drawing.Color.Silver
-        Me.MatrıxButton1.Movedown2 = System.Drawing.Color.DarkGray
-        Me.MatrıxButton1.Movenormal1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton1.Movenormal2 = System.Drawing.Color.Silver
-        Me.MatrıxButton1.Name = "MatrıxButton1"
-        Me.MatrıxButton1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.MatrıxButton1.ShapeStyle = Mytab.Mytab.Style.vista_button_dark
-        Me.MatrıxButton1.Size = New System.Drawing.Size(143, 33)
-        Me.MatrıxButton1.TabIndex = 28
-        Me.MatrıxButton1.VievState = Mytab.Mytab.VState.onmouse_drop
-        Me.MatrıxButton1.ViewImage = True
+        Me.MatrixButton1.ActiveAlpha = 100
+        Me.MatrixButton1.ActiveColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.MatrixButton1.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.MatrixButton1.AutoScroll = True
+        Me.MatrixButton1.BackColor = System.Drawing.Color.Transparent
+        Me.MatrixButton1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.MatrixButton1.btnimage = Nothing
+        Me.MatrixButton1.Caption = "Kaydet"
+        Me.MatrixButton1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MatrixButton1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MatrixButton1.HoverAlpha = 100
+        Me.MatrixButton1.HoverColor = System.Drawing.Color.SteelBlue
+        Me.MatrixButton1.Image = My.Resources.Resources.disket
+        Me.MatrixButton1.Location = New System.Drawing.Point(584, 23)
+        Me.MatrixButton1.MoveColor1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.MatrixButton1.MoveColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.MatrixButton1.Movedown1 = System.Drawing.Color.Silver
+        Me.MatrixButton1.Movedown2 = System.Drawing.Color.DarkGray
+        Me.MatrixButton1.Movenormal1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.MatrixButton1.Movenormal2 = System.Drawing.Color.Silver
+        Me.MatrixButton1.Name = "MatrixButton1"
+        Me.MatrixButton1.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.MatrixButton1.ShapeStyle = Mytab.Mytab.Style.vista_button_dark
+        Me.MatrixButton1.Size = New System.Drawing.Size(143, 33)
+        Me.MatrixButton1.TabIndex = 28
+        Me.MatrixButton1.VievState = Mytab.Mytab.VState.onmouse_drop
+        Me.MatrixButton1.ViewImage = True
         '
         'txt0savefile
         '
@@ -1429,7 +1429,7 @@ Partial Public Class Form1
         Me.GroupBox8.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.GroupBox8.Controls.Add(Me.MatrıxButton2)
+        Me.GroupBox8.Controls.Add(Me.MatrixButton2)
         Me.GroupBox8.Controls.Add(Me.removeemaillist)
         Me.GroupBox8.Location = New System.Drawing.Point(8, 118)
         Me.GroupBox8.Name = "GroupBox8"
@@ -1438,35 +1438,35 @@ Partial Public Class Form1
         Me.GroupBox8.TabStop = False
         Me.GroupBox8.Text = "Silinecekler Listesi"
         '
-        'MatrıxButton2
+        'MatrixButton2
         '
-        Me.MatrıxButton2.ActiveAlpha = 100
-        Me.MatrıxButton2.ActiveColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MatrıxButton2.AutoScroll = True
-        Me.MatrıxButton2.BackColor = System.Drawing.Color.Transparent
-        Me.MatrıxButton2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.MatrıxButton2.btnimage = Nothing
-        Me.MatrıxButton2.Caption = "Dosya Aç"
-        Me.MatrıxButton2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.MatrıxButton2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MatrıxButton2.HoverAlpha = 100
-        Me.MatrıxButton2.HoverColor = System.Drawing.Color.SteelBlue
-        Me.MatrıxButton2.Image = CType(resources.GetObject("MatrıxButton2.Image"), System.Drawing.Image)
-        Me.MatrıxButton2.Location = New System.Drawing.Point(573, 15)
-        Me.MatrıxButton2.MoveColor1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton2.MoveColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton2.Movedown1 = System.Drawing.Color.Silver
-        Me.MatrıxButton2.Movedown2 = System.Drawing.Color.DarkGray
-        Me.MatrıxButton2.Movenormal1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
-        Me.MatrıxButton2.Movenormal2 = System.Drawing.Color.Silver
-        Me.MatrıxButton2.Name = "MatrıxButton2"
-        Me.MatrıxButton2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.MatrıxButton2.ShapeStyle = Mytab.Mytab.Style.vista_button_dark
-        Me.MatrıxButton2.Size = New System.Drawing.Size(144, 33)
-        Me.MatrıxButton2.TabIndex = 28
-        Me.MatrıxButton2.VievState = Mytab.Mytab.VState.onmouse_click
-        Me.MatrıxButton2.ViewImage = True
+        Me.MatrixButton2.ActiveAlpha = 100
+        Me.MatrixButton2.ActiveColor = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.MatrixButton2.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.MatrixButton2.AutoScroll = True
+        Me.MatrixButton2.BackColor = System.Drawing.Color.Transparent
+        Me.MatrixButton2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.MatrixButton2.btnimage = Nothing
+        Me.MatrixButton2.Caption = "Dosya Aç"
+        Me.MatrixButton2.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.MatrixButton2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MatrixButton2.HoverAlpha = 100
+        Me.MatrixButton2.HoverColor = System.Drawing.Color.SteelBlue
+        Me.MatrixButton2.Image = CType(resources.GetObject("MatrixButton2.Image"), System.Drawing.Image)
+        Me.MatrixButton2.Location = New System.Drawing.Point(573, 15)
+        Me.MatrixButton2.MoveColor1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.MatrixButton2.MoveColor2 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.MatrixButton2.Movedown1 = System.Drawing.Color.Silver
+        Me.MatrixButton2.Movedown2 = System.Drawing.Color.DarkGray
+        Me.MatrixButton2.Movenormal1 = System.Drawing.Color.FromArgb(CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer), CType(CType(243, Byte), Integer))
+        Me.MatrixButton2.Movenormal2 = System.Drawing.Color.Silver
+        Me.MatrixButton2.Name = "MatrixButton2"
+        Me.MatrixButton2.RightToLeft = System.Windows.Forms.RightToLeft.Yes
+        Me.MatrixButton2.ShapeStyle = Mytab.Mytab.Style.vista_button_dark
+        Me.MatrixButton2.Size = New System.Drawing.Size(144, 33)
+        Me.MatrixButton2.TabIndex = 28
+        Me.MatrixButton2.VievState = Mytab.Mytab.VState.onmouse_click
+        Me.MatrixButton2.ViewImage = True
         '
         'removeemaillist
         '

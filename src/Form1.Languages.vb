@@ -182,7 +182,7 @@ Partial Public Class Form1
         'buttons-----------
 
         btnDsyAc.Caption = "Dosyadan Aç"
-        MatrıxButton1.Caption = "Kaydet"
+        MatrixButton1.Caption = "Kaydet"
         btnAdd.Text = "Ekle"
         BtnSil.Text = "Sil"
         Button2.Text = "Ekle"
@@ -192,7 +192,7 @@ Partial Public Class Form1
         Button3.Text = "Gelişmiş"
         Button11.Text = "Ekle"
         Button10.Text = "Sil"
-        MatrıxButton2.Caption = "Dosya Aç"
+        MatrixButton2.Caption = "Dosya Aç"
 
         ' All three image properties get the same resource, so the button shows the same picture
         ' whether it is enabled or disabled. Turkish uses the Enable_image resources here, and the
@@ -309,7 +309,7 @@ Partial Public Class Form1
         'buttons-----------
 
         btnDsyAc.Caption = "From File"
-        MatrıxButton1.Caption = "Save"
+        MatrixButton1.Caption = "Save"
         btnAdd.Text = "Add"
         BtnSil.Text = "Remove"
         Button2.Text = "Add"
@@ -319,7 +319,7 @@ Partial Public Class Form1
         Button3.Text = "Advance"
         Button11.Text = "Add"
         Button10.Text = "Remove"
-        MatrıxButton2.Caption = "Open File"
+        MatrixButton2.Caption = "Open File"
 
         ' English swaps in stop_en and start_en for all three image properties of each control.
         stop_button.Image = My.Resources.stop_en
@@ -433,7 +433,7 @@ Partial Public Class Form1
         'buttons-----------
 
         btnDsyAc.Caption = "Aus Datei"
-        MatrıxButton1.Caption = "Sichern"
+        MatrixButton1.Caption = "Sichern"
         btnAdd.Text = "Hinzufügen"
         BtnSil.Text = "Entfernen"
         Button2.Text = "Hinzufügen"
@@ -443,7 +443,7 @@ Partial Public Class Form1
         Button3.Text = "Advance"
         Button11.Text = "Hinzufügen"
         Button10.Text = "Entfernen"
-        MatrıxButton2.Caption = "Aus Datei"
+        MatrixButton2.Caption = "Aus Datei"
 
         ' German uses the stoppen_ger and start_ger resources for all three image properties of
         ' each control.
@@ -560,7 +560,7 @@ Partial Public Class Form1
         'buttons-----------
 
         btnDsyAc.Caption = "Abierto de archivo"
-        MatrıxButton1.Caption = "Salvar"
+        MatrixButton1.Caption = "Salvar"
         btnAdd.Text = "Agregar"
         BtnSil.Text = "Eliminar"
         Button2.Text = "Agregar"
@@ -570,7 +570,7 @@ Partial Public Class Form1
         Button3.Text = "Advance"
         Button11.Text = "Agregar"
         Button10.Text = "Eliminar"
-        MatrıxButton2.Caption = "Abierto de archivo"
+        MatrixButton2.Caption = "Abierto de archivo"
 
         ' Spanish uses the stop_sp and start_sp resources for all three image properties of each
         ' control.
@@ -648,9 +648,9 @@ Partial Public Class Form1
         TabPage6.Text = "Enlever conformément à la liste" : Label7.Text = "Compare deux différentes listes de courrier et ""EXCLUT"" les mêmes listes de diffusion de la liste" & vbTab & "." : GroupBox8.Text = "Liste des postes à enlever "
         TabPage2.Text = "Répartissez les fichiers" : Label3.Text = "Selon le nombre de mails ou le nombre de fichiers que vous le souhaitez, ce ""SÉPARE"" mail du destinataire dans votre liste d’adresses" & vbTab & "." : RadioButton1.Text = "Selon le nombre d’e-mails" : RadioButton2.Text = "Selon le nombre de fichiers"
         TabPage10.Text = "TriA-z" : Label9.Text = "Cette sorte l’ensemble de votre e-mail liste par ordre alphabétique "" A à Z ." : Label29.Text = "Cette sorte l’ensemble de votre e-mail liste par ordre "" Domain ." : SmoothProgressBar1.Text = "Situation: En attendant" & vbTab
-        btnDsyAc.Caption = "À partir du fichier" : MatrıxButton1.Caption = "Sauver"
+        btnDsyAc.Caption = "À partir du fichier" : MatrixButton1.Caption = "Sauver"
         btnAdd.Text = "Ajouter" : BtnSil.Text = "Supprimer" : Button2.Text = "Ajouter" : Button1.Text = "Supprimer" : Button5.Text = "Prendre Critères" : Button9.Text = "Sauver" : Button3.Text = "Advance" : Button11.Text = "Ajouter" : Button10.Text = "Supprimer"
-        MatrıxButton2.Caption = "À partir du fichier"
+        MatrixButton2.Caption = "À partir du fichier"
         ' All three states use the same image, so the button looks the same whether enabled or
         ' disabled.
         stop_button.Image = My.Resources.stop_fr : stop_button.Disable_image = My.Resources.stop_fr : stop_button.Enable_image = My.Resources.stop_fr
@@ -708,9 +708,9 @@ Partial Public Class Form1
         TabPage6.Text = "Rimuovi in accordo alla lista" : Label7.Text = "Metti a confronto due liste di indirizzi email e ""ESCLUDI"" le stesse liste di email dalla lista." : GroupBox8.Text = "Lista di unità da rimuovere "
         TabPage2.Text = "Dividi i documenti" : Label3.Text = "in accordo al numero di email o al numero di documenti che desideri, questa opzione ""DIVIDE"" gli indirizzi email nella tua lista email." : RadioButton1.Text = "In accordo al numero di email" : RadioButton2.Text = "In accordo al numero di Documenti"
         TabPage10.Text = "Classifica come A - Z" : Label9.Text = "Questa opzione clessifica l'intera lista delle tue email in ordine alfabetico da ""A a Z""." : Label29.Text = "Questa opzione clessifica l'intera lista delle tue email in ordine da ""Domain""." : SmoothProgressBar1.Text = "Stato: in attesa"
-        btnDsyAc.Caption = "Da file" : MatrıxButton1.Caption = "Salvare"
+        btnDsyAc.Caption = "Da file" : MatrixButton1.Caption = "Salvare"
         btnAdd.Text = "Aggiungere" : BtnSil.Text = "Rimuovere" : Button2.Text = "Aggiungere" : Button1.Text = "Rimuovere" : Button5.Text = "Prendete Criteri" : Button9.Text = "Salvare" : Button3.Text = "Advance" : Button11.Text = "Aggiungere" : Button10.Text = "Rimuovere"
-        MatrıxButton2.Caption = "Da file"
+        MatrixButton2.Caption = "Da file"
         stop_button.Image = My.Resources.stop_it : stop_button.Disable_image = My.Resources.stop_it : stop_button.Enable_image = My.Resources.stop_it
         Me.PictureBox1.Image = My.Resources.start_it : Me.PictureBox1.Disable_image = My.Resources.start_it : Me.PictureBox1.Enable_image = My.Resources.start_it
         GroupBox1.Text = "E-mail List" : GroupBox3.Text = "E-mail elenchi" : GroupBox4.Text = "Elenco di uscita"

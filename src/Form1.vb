@@ -10,10 +10,7 @@ Partial Public Class Form1
     Friend WithEvents PictureBox2 As My_button
     Friend WithEvents txt0savefile As System.Windows.Forms.TextBox
     Private WithEvents btnDsyAc As Mytab.Mytab.MATRIXButton
-    ''' <summary>
-    ''' This name is spelled with a dotless ı, so every reference must use that exact character.
-    ''' </summary>
-    Private WithEvents MatrıxButton1 As Mytab.Mytab.MATRIXButton
+    Private WithEvents MatrixButton1 As Mytab.Mytab.MATRIXButton
     Private WithEvents BtnSil As System.Windows.Forms.Button
     Private WithEvents btnAdd As System.Windows.Forms.Button
     Private WithEvents Button1 As System.Windows.Forms.Button
@@ -28,7 +25,7 @@ Partial Public Class Form1
     Private WithEvents Button10 As System.Windows.Forms.Button
     Private WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
-    Private WithEvents MatrıxButton2 As Mytab.Mytab.MATRIXButton
+    Private WithEvents MatrixButton2 As Mytab.Mytab.MATRIXButton
     Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents emailCount As System.Windows.Forms.TextBox
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton

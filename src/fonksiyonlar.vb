@@ -529,13 +529,13 @@ Public Class fonksiyonlar
         End If
 
     End Function
-    Public Function İsTurkceKarakter(ByVal text As String) As Boolean
+    Public Function IsTurkceKarakter(ByVal text As String) As Boolean
         text = text.ToLower
         Dim t As String() = {"ş", "ü", "ö", "ç", "ı", "ğ"}
         For i = 0 To UBound(t)
             ' The first match returns True. With no match, the default False is returned.
             While (text.IndexOf(t(i)) > -1)
-                İsTurkceKarakter = True : Exit Function
+                IsTurkceKarakter = True : Exit Function
             End While
         Next
     End Function
