@@ -186,7 +186,7 @@ Public Class CustomTabControl
 
             bounds.Inflate(2, 2)
 
-            ControlPaint.DrawBorder(e.Graphics, bounds, Color.FromArgb(78, 135, 175), ButtonBorderStyle.Solid)
+            ControlPaint.DrawBorder(e.Graphics, bounds, ThemedColors.ToolBorder, ButtonBorderStyle.Solid)
 
         End If
 

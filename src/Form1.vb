@@ -47,7 +47,7 @@ Partial Public Class Form1
         ' handler fires while the controls are being built.
         demo = True
         tektray = False
-        a = New xml_text_class()
+        xml_text = New xml_text_class()
         fonk = New fonksiyonlar()
 
         'This call is required by the Windows Form Designer.
@@ -183,7 +183,7 @@ Partial Public Class Form1
     Friend WithEvents PictureBox1 As My_button
     Friend WithEvents fonk As fonksiyonlar
     Private OfficeMenus1 As Dev4Arabs.OfficeMenus
-    Private a As xml_text_class
+    Private xml_text As xml_text_class
     ''' <summary>
     ''' Demo (trial) mode: set in the constructor and never switched off.
     ''' </summary>

@@ -109,10 +109,9 @@ Public Class fonksiyonlar
         End Set
     End Property
     Public Sub Birlestir()
-        Dim x, bildiri, satir, dosyaboyut, okunan, okunanstr As Integer
+        Dim x, bildiri, satir, dosyaboyut, okunan, parcaboyut As Integer
         Dim str As String
         satir = 0
-        Dim h As Integer
         str = String.Empty
         Dim sure As Date
         bildiri = FreeFile()
@@ -145,19 +144,18 @@ Public Class fonksiyonlar
                         Exit Sub
                     End If
                     okunan = 0
-                    okunanstr = 2097152
-                    If (dosyaboyut <= okunanstr) Then
+                    parcaboyut = 2097152
+                    If (dosyaboyut <= parcaboyut) Then
                         okunan = dosyaboyut
                         dosyaboyut = 0
                     Else
-                        okunan = okunanstr
-                        dosyaboyut -= 2097152
+                        okunan = parcaboyut
+                        dosyaboyut -= parcaboyut
                     End If
                     str = Space(okunan)
                     FileGet(x, str, , False)
-                    If (str.ToString <> String.Empty) Then
-                        Print(bildiri, str.ToString)
-                        h += UBound(str.Split(Chr(13)))
+                    If (str <> String.Empty) Then
+                        Print(bildiri, str)
                         ' A line break goes after the last chunk of every file except the final
                         ' one, so the last line of one file does not run into the first line of
                         ' the next.
@@ -415,7 +413,6 @@ Public Class fonksiyonlar
         Dim sure() As String
         Dim dk, sn As String
         If str_sure.IndexOf(",") > -1 Then
-            Dim a As Integer = str_sure.IndexOf(",")
             sure = str_sure.Split(",")
             dk = sure(0)
             ' A zero part after the comma is raised to 1 before it is turned into seconds.
@@ -453,7 +450,6 @@ Public Class fonksiyonlar
     ''' Returns False to reject the address and True to keep it.
     ''' </summary>
     Public Function filtered(ByVal text As String) As Boolean
-        Dim n As Integer = text.IndexOf(".")
         Dim karakter As String
         If filterdoubledot = True Then
             If text.IndexOf("..") > -1 Then Return False
@@ -508,15 +504,11 @@ Public Class fonksiyonlar
     Public Function turkcekarakterengelle(ByRef text As String, Optional ByVal enable As Boolean = False) As Boolean
 
         If turkcekarakterengelli = True Then
-            Dim t2 As String()
-            Dim t3 As String()
             ' The text is lowercased first, so uppercase Turkish letters are replaced too and the
             ' result is all lowercase.
             text = text.ToLower
-            Dim t4() As String = {"ş", "ü", "ö", "ç", "ı", "ğ"}
-            t2 = t4
-            Dim t5() As String = {"s", "u", "o", "c", "i", "g"}
-            t3 = t5
+            Dim t2() As String = {"ş", "ü", "ö", "ç", "ı", "ğ"}
+            Dim t3() As String = {"s", "u", "o", "c", "i", "g"}
 
             For i = 0 To UBound(t2)
                 While (text.IndexOf(t2(i)) > -1)
